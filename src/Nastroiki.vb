@@ -1,0 +1,3 @@
+Public Class Nastroiki
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Pleasewaitform
+
+End Class

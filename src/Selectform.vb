@@ -1,0 +1,3 @@
+Public Class Selectform
+
+End Class

@@ -1,0 +1,3 @@
+Public Class deletefile
+
+End Class

@@ -1,0 +1,3 @@
+Public Class rootform
+
+End Class
