@@ -102,17 +102,17 @@ Public Class Form1
             ' lets the user confirm, and cancelling throws, which ends the save after the lists
             ' were renamed.
             My.Computer.FileSystem.DeleteFile(rootform.TextBox4.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\filelist.pak", rootform.TextBox4.Text)
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\filelist.pak", rootform.TextBox4.Text)
         End If
         If WaterdatToolStripMenuItem.Checked = True Then
             ToolStripProgressBar2.Value = 50
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\common\data\water.dat", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\water.dat", rootform.TextBox3.Text + "\common\data\water.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\water.dat", rootform.TextBox3.Text + "\common\data\water.dat")
         End If
         ToolStripProgressBar2.Value = 65
         If PathsimgToolStripMenuItem.Checked = True Then
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\pc\data\cdimages\paths.img", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\paths.img", rootform.TextBox2.Text)
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\paths.img", rootform.TextBox2.Text)
         End If
         ToolStripProgressBar2.Value = 70
         ' The eight names deleted here match the eight copied below one to one; a file added to
@@ -127,15 +127,15 @@ Public Class Form1
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\common\data\paths\TracksQueens.dat", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\common\data\paths\TracksQueens2.dat", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             ToolStripProgressBar2.Value = 75
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\CableCar_northern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_northern.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\CableCar_southern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_southern.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\tracks3.dat", rootform.TextBox3.Text + "\common\data\paths\tracks3.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksBronx.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\CableCar_northern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_northern.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\CableCar_southern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_southern.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\tracks3.dat", rootform.TextBox3.Text + "\common\data\paths\tracks3.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksBronx.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx.dat")
             ToolStripProgressBar2.Value = 80
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksBronx2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx2.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksBronxMission.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronxMission.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksQueens.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksQueens2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens2.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksBronx2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx2.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksBronxMission.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronxMission.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksQueens.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksQueens2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens2.dat")
         End If
         ToolStripProgressBar2.Value = 90
         Form2.ListBox1.Items.Add("//////Clean:copyfile//////")

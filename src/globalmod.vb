@@ -38,12 +38,12 @@ Public Class globalmod
             ' done.
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\common\data\water.dat", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             ' The delete above clears the target name; without it this copy would throw.
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\water.dat", rootform.TextBox3.Text + "\common\data\water.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\water.dat", rootform.TextBox3.Text + "\common\data\water.dat")
         End If
 
         If CheckBox4.Checked = True Then
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\pc\data\cdimages\paths.img", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\paths.img", rootform.TextBox2.Text)
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\paths.img", rootform.TextBox2.Text)
         End If
 
         ' Each deleted file gets a replacement of the same name below, so both lists must stay in
@@ -57,14 +57,14 @@ Public Class globalmod
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\common\data\paths\TracksBronxMission.dat", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\common\data\paths\TracksQueens.dat", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             My.Computer.FileSystem.DeleteFile(rootform.TextBox3.Text + "\common\data\paths\TracksQueens2.dat", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\CableCar_northern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_northern.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\CableCar_southern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_southern.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\tracks3.dat", rootform.TextBox3.Text + "\common\data\paths\tracks3.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksBronx.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksBronx2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx2.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksBronxMission.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronxMission.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksQueens.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens.dat")
-            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\files\Train paths\TracksQueens2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens2.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\CableCar_northern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_northern.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\CableCar_southern.dat", rootform.TextBox3.Text + "\common\data\paths\CableCar_southern.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\tracks3.dat", rootform.TextBox3.Text + "\common\data\paths\tracks3.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksBronx.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksBronx2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronx2.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksBronxMission.dat", rootform.TextBox3.Text + "\common\data\paths\TracksBronxMission.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksQueens.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens.dat")
+            My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\Train paths\TracksQueens2.dat", rootform.TextBox3.Text + "\common\data\paths\TracksQueens2.dat")
         End If
         ' filelist.pak is moved, not copied, into the backup so its path is free; the copy on the
         ' next line needs that, as CopyFile here fails when the target already exists.
