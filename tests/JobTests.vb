@@ -1,0 +1,214 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True, MaxParallelThreads:=1)>
+
+' One test a job (J1-J8), each through the program's own forms as they are joined from
+' Startingform on, then the rules and error paths that the jobs rest on.
+Public Class JobTests
+    Private Shared Function Lines(ByVal items As IEnumerable) As String()
+        Return items.Cast(Of String)().ToArray()
+    End Function
+
+    <Fact>
+    Public Sub StartLoadsTheGameListsInTheStoredLanguage()
+        Using folder As New ProgramFolder
+            File.WriteAllText(Path.Combine(folder.Program, "Files", "Languages.txt"), "English")
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            Assert.True(editor.Visible)
+            Assert.Equal({"IDE pc:/data/maps/props/a.ide", "IPL pc:/data/maps/manhat/m.wpl"}, Lines(editor.CheckedListBox1.Items))
+            Assert.Equal(2, editor.CheckedListBox1.CheckedItems.Count)
+            Assert.Equal({"pc:/data/maps/props/a.img", "pc:/data/maps/manhat/m.img"}, Lines(editor.ListBox1.Items))
+            Dim mapFiles = Lines(App.Forms.deletefile.ListBox1.Items).Select(Function(file) file.Substring(file.LastIndexOfAny({"/"c, "\"c}) + 1))
+            Assert.Equal({"a.IDE", "g.img", "i.wpl", "m.img", "m.wpl"}, mapFiles.OrderBy(Function(name) name, StringComparer.Ordinal))
+            Assert.Equal("Load GTA IV", editor.Button12.Text)
+            Assert.Equal("Delete files(Beta)", App.Forms.deletefile.Text)
+            Assert.Equal(folder.Game, App.Forms.Nastroiki.TextBox1.Text)
+            Assert.Contains("//////Starting program:Reading gta.dat, images.txt//////", Lines(App.Forms.Form2.ListBox1.Items))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartReportsEachMissingPart()
+        Using folder As New ProgramFolder
+            File.Delete(Path.Combine(folder.Program, "Files", "paths.img"))
+            folder.Start()
+            Assert.Equal("Не найдена папка Files", folder.Messages.First())
+        End Using
+        Using folder As New ProgramFolder
+            File.Delete(Path.Combine(folder.Program, "Files", "propitesdir.txt"))
+            folder.Start()
+            Assert.Equal({"Не выбрана директория игры! Ошибка приложения!", "Не найден GTAIV.exe!"}, folder.Messages)
+            Assert.True(App.Forms.Form2.Visible)
+            Assert.Empty(App.Forms.Form1.CheckedListBox1.Items)
+        End Using
+        Using folder As New ProgramFolder
+            File.Delete(folder.GamePath("GTAIV.exe"))
+            folder.Start()
+            Assert.Equal({"Не найден GTAIV.exe!"}, folder.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GtaDatLinesAreAddedAndEdited()
+        Using folder As New ProgramFolder
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            Assert.False(editor.Button5.Enabled)
+            editor.CheckedListBox1.SelectedIndex = 1
+            ProgramFolder.Click(editor.CheckedListBox1)
+            Assert.Equal("IPL pc:/data/maps/manhat/m.wpl", editor.TextBox1.Text)
+            Assert.Equal("1", editor.TextBox3.Text)
+            editor.TextBox1.Text = "IDE pc:/data/maps/new.ide"
+            editor.Button5.PerformClick()
+            Assert.Equal({"IDE pc:/data/maps/props/a.ide", "IDE pc:/data/maps/new.ide", "IPL pc:/data/maps/manhat/m.wpl"}, Lines(editor.CheckedListBox1.Items))
+            editor.CheckedListBox1.SelectedIndex = 0
+            ProgramFolder.Click(editor.CheckedListBox1)
+            editor.TextBox1.Text = "IDE pc:/data/maps/props/b.ide"
+            editor.Button6.PerformClick()
+            Assert.Equal({"IDE pc:/data/maps/props/b.ide", "IDE pc:/data/maps/new.ide", "IPL pc:/data/maps/manhat/m.wpl"}, Lines(editor.CheckedListBox1.Items))
+            editor.TextBox1.Text = ""
+            Assert.False(editor.Button5.Enabled)
+            Assert.False(editor.Button6.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImagesTxtLinesAreAddedAndDeleted()
+        Using folder As New ProgramFolder
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            editor.TabControl1.SelectedTab = editor.TabPage2
+            editor.ListBox1.SelectedIndex = 1
+            Assert.Equal("pc:/data/maps/manhat/m.img", editor.TextBox7.Text)
+            editor.TextBox7.Text = "pc:/data/maps/new.img"
+            editor.Button3.PerformClick()
+            Assert.Equal({"pc:/data/maps/props/a.img", "pc:/data/maps/new.img", "pc:/data/maps/manhat/m.img"}, Lines(editor.ListBox1.Items))
+            editor.ListBox1.SelectedIndex = 0
+            editor.Button8.PerformClick()
+            Assert.Equal({"pc:/data/maps/new.img", "pc:/data/maps/manhat/m.img"}, Lines(editor.ListBox1.Items))
+            editor.TextBox7.Text = ""
+            Assert.False(editor.Button3.Enabled)
+            Assert.False(editor.Button8.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheTickedLinesAndTheFlaggedWaterDat()
+        Using folder As New ProgramFolder
+            File.WriteAllText(Path.Combine(folder.Program, "Files", "water.dat"), "clean water")
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            editor.CheckedListBox1.SetItemChecked(0, False)
+            editor.WaterdatToolStripMenuItem.PerformClick()
+            editor.Button2.PerformClick()
+            Assert.Equal(ProgramFolder.Header.Concat({"IPL pc:/data/maps/manhat/m.wpl"}), File.ReadAllLines(folder.GamePath("common/data/gta.dat")))
+            Assert.Equal({"pc:/data/maps/props/a.img", "pc:/data/maps/manhat/m.img"}, File.ReadAllLines(folder.GamePath("common/data/images.txt")))
+            Assert.False(File.Exists(folder.GamePath("common/data/gtaold.dat")))
+            Assert.False(File.Exists(folder.GamePath("common/data/imagesold.dat")))
+            Assert.Equal("clean water", File.ReadAllText(folder.GamePath("common/data/water.dat")))
+            Assert.Equal({"Delete old files!", "Изменения сохранены"}, folder.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveReplacesOnlyTheFilesWhoseCleanFlagIsTicked()
+        Using folder As New ProgramFolder
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            editor.TrainPathsToolStripMenuItem.PerformClick()
+            editor.FilelistpakToolStripMenuItem.PerformClick()
+            editor.PathsimgToolStripMenuItem.PerformClick()
+            editor.PathsimgToolStripMenuItem.PerformClick()
+            editor.Button2.PerformClick()
+            For Each name In ProgramFolder.TrainPaths
+                Assert.Equal("", File.ReadAllText(folder.GamePath("common/data/paths/" & name & ".dat")))
+            Next
+            Assert.Equal("", File.ReadAllText(folder.GamePath("pc/data/filelist.pak")))
+            Assert.Equal("game's pc/data/cdimages/paths.img", File.ReadAllText(folder.GamePath("pc/data/cdimages/paths.img")))
+            Assert.Equal("game's common/data/water.dat", File.ReadAllText(folder.GamePath("common/data/water.dat")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LanguageRelabelsTheFormsAndIsStored()
+        Using folder As New ProgramFolder
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            Dim stored = Path.Combine(folder.Program, "Files", "Languages.txt")
+            editor.АнглийскийEnglishToolStripMenuItem.PerformClick()
+            Assert.Equal("English", File.ReadAllText(stored))
+            Assert.Equal("Save changes", editor.Button2.Text)
+            Assert.Equal("Clean", App.Forms.globalmod.Button1.Text)
+            editor.РусскийRussianToolStripMenuItem.PerformClick()
+            Assert.Equal("Russian", File.ReadAllText(stored))
+            Assert.Equal("Сохранить изменения", editor.Button2.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CompleteCleanBacksUpAndKeepsTheSystemMaps()
+        Using folder As New ProgramFolder
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            editor.TabControl1.SelectedTab = editor.TabPage3
+            editor.Button4.PerformClick()
+            Dim cleaner = App.Forms.globalmod
+            Assert.True(cleaner.Visible)
+            Assert.Equal("All Clean", cleaner.Text)
+            Dim backup = Path.Combine(folder.Root, "backup")
+            cleaner.TextBox1.Text = backup
+            cleaner.CheckBox3.Checked = True
+            Try
+                cleaner.Button1.PerformClick()
+            Catch ex As ComponentModel.Win32Exception
+                ' The last step hands the backup folder to the desktop, which this machine has not.
+            End Try
+            Assert.Equal({"Complete!"}, folder.Messages)
+            Assert.Equal(App.Forms.root_form2.gtadatclean.Text, File.ReadAllText(folder.GamePath("common/data/gta.dat")))
+            Assert.Equal(App.Forms.root_form2.imagestxtclean.Text, File.ReadAllText(folder.GamePath("common/data/images.txt")))
+            Assert.Equal("", File.ReadAllText(folder.GamePath("common/data/water.dat")))
+            Assert.Equal("", File.ReadAllText(folder.GamePath("pc/data/filelist.pak")))
+            Dim saved = Path.Combine(backup, "backupfilesGTAIV")
+            Assert.StartsWith("#" & vbCrLf & "# Load IDEs", File.ReadAllText(Path.Combine(saved, "common", "data", "gta.dat")))
+            Assert.Equal("game's pc/data/filelist.pak", File.ReadAllText(Path.Combine(saved, "pc", "data", "filelist.pak")))
+            Assert.True(File.Exists(Path.Combine(saved, "pc", "data", "maps", "manhat", "m.wpl")))
+            Assert.Equal({"generic", "interiors", "props"}, Directory.GetDirectories(folder.GamePath("pc/data/maps")).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(d) d))
+            Assert.True(File.Exists(folder.GamePath("pc/data/maps/props/a.IDE")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CompleteCleanWithoutABackupFolderDoesNothing()
+        Using folder As New ProgramFolder
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            editor.TabControl1.SelectedTab = editor.TabPage3
+            editor.Button4.PerformClick()
+            Dim cleaner = App.Forms.globalmod
+            cleaner.Button1.PerformClick()
+            Assert.Equal({"Choose the game directory for backup of files!"}, folder.Messages)
+            Assert.True(File.Exists(folder.GamePath("pc/data/maps/manhat/m.wpl")))
+            Assert.StartsWith("#" & vbCrLf & "# Load IDEs", File.ReadAllText(folder.GamePath("common/data/gta.dat")))
+            cleaner.Button3.PerformClick()
+            Assert.True(App.Forms.Form1.Visible)
+            Assert.Equal(2, App.Forms.Form1.CheckedListBox1.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaunchCreatesTheShortcutOnceAndStartsTheGame()
+        Using folder As New ProgramFolder
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LaunchGTAIV.exe"), folder.GamePath("LaunchGTAIV.exe"))
+            folder.Start()
+            Dim log = folder.GamePath("LaunchGTAIV.log")
+            App.Forms.Form1.Button12.PerformClick()
+            Assert.True(File.Exists(Path.Combine(folder.Program, "Launch.lnk")))
+            App.Forms.Form1.Button12.PerformClick()
+            Dim waited = Stopwatch.StartNew()
+            While (Not File.Exists(log) OrElse File.ReadAllLines(log).Length < 2) AndAlso waited.Elapsed.TotalSeconds < 10
+                Threading.Thread.Sleep(100)
+            End While
+            Assert.Equal(2, File.ReadAllLines(log).Length)
+            Assert.All(File.ReadAllLines(log), Sub(line) Assert.StartsWith("LaunchGTAIV.exe started in " & folder.Game, line))
+        End Using
+    End Sub
+End Class
