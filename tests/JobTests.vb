@@ -117,13 +117,14 @@ Public Class JobTests
             editor.TrainPathsToolStripMenuItem.PerformClick()
             editor.FilelistpakToolStripMenuItem.PerformClick()
             editor.PathsimgToolStripMenuItem.PerformClick()
-            editor.PathsimgToolStripMenuItem.PerformClick()
+            editor.WaterdatToolStripMenuItem.PerformClick()
+            editor.WaterdatToolStripMenuItem.PerformClick()
             editor.Button2.PerformClick()
             For Each name In ProgramFolder.TrainPaths
                 Assert.Equal("", File.ReadAllText(folder.GamePath("common/data/paths/" & name & ".dat")))
             Next
             Assert.Equal("", File.ReadAllText(folder.GamePath("pc/data/filelist.pak")))
-            Assert.Equal("game's pc/data/cdimages/paths.img", File.ReadAllText(folder.GamePath("pc/data/cdimages/paths.img")))
+            Assert.Equal("", File.ReadAllText(folder.GamePath("pc/data/cdimages/paths.img")))
             Assert.Equal("game's common/data/water.dat", File.ReadAllText(folder.GamePath("common/data/water.dat")))
         End Using
     End Sub
@@ -156,7 +157,9 @@ Public Class JobTests
             Assert.Equal("All Clean", cleaner.Text)
             Dim backup = Path.Combine(folder.Root, "backup")
             cleaner.TextBox1.Text = backup
+            cleaner.CheckBox2.Checked = True
             cleaner.CheckBox3.Checked = True
+            cleaner.CheckBox4.Checked = True
             Try
                 cleaner.Button1.PerformClick()
             Catch ex As ComponentModel.Win32Exception
@@ -165,8 +168,9 @@ Public Class JobTests
             Assert.Equal({"Complete!"}, folder.Messages)
             Assert.Equal(App.Forms.root_form2.gtadatclean.Text, File.ReadAllText(folder.GamePath("common/data/gta.dat")))
             Assert.Equal(App.Forms.root_form2.imagestxtclean.Text, File.ReadAllText(folder.GamePath("common/data/images.txt")))
-            Assert.Equal("", File.ReadAllText(folder.GamePath("common/data/water.dat")))
-            Assert.Equal("", File.ReadAllText(folder.GamePath("pc/data/filelist.pak")))
+            For Each name In ProgramFolder.TrainPaths.Select(Function(train) "common/data/paths/" & train & ".dat").Concat({"common/data/water.dat", "pc/data/cdimages/paths.img", "pc/data/filelist.pak"})
+                Assert.Equal("", File.ReadAllText(folder.GamePath(name)))
+            Next
             Dim saved = Path.Combine(backup, "backupfilesGTAIV")
             Assert.StartsWith("#" & vbCrLf & "# Load IDEs", File.ReadAllText(Path.Combine(saved, "common", "data", "gta.dat")))
             Assert.Equal("game's pc/data/filelist.pak", File.ReadAllText(Path.Combine(saved, "pc", "data", "filelist.pak")))
