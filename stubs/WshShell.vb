@@ -24,7 +24,7 @@ Public Class WshShortcut
 
     Public Sub Save()
         IO.File.WriteAllText(LocalPath(FullName), "#!/bin/sh" & vbLf & "cd '" & LocalPath(WorkingDirectory) & "' && exec '" & LocalPath(TargetPath) & "'" & vbLf)
-        Process.Start("chmod", "+x """ & LocalPath(FullName) & """").WaitForExit()
+        Shell("chmod +x """ & LocalPath(FullName) & """", AppWinStyle.Hide, True)
     End Sub
 
     ' The paths come with Windows separators; the launcher and chmod need this machine's.

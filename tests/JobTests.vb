@@ -160,12 +160,9 @@ Public Class JobTests
             cleaner.CheckBox2.Checked = True
             cleaner.CheckBox3.Checked = True
             cleaner.CheckBox4.Checked = True
-            Try
-                cleaner.Button1.PerformClick()
-            Catch ex As ComponentModel.Win32Exception
-                ' The last step hands the backup folder to the desktop, which this machine has not.
-            End Try
+            cleaner.Button1.PerformClick()
             Assert.Equal({"Complete!"}, folder.Messages)
+            Assert.Equal({Path.Combine(backup, "backupfilesGTAIV")}, ProgramFolder.LinesWhenWritten(folder.Opened, 1))
             Assert.Equal(App.Forms.root_form2.gtadatclean.Text, File.ReadAllText(folder.GamePath("common/data/gta.dat")))
             Assert.Equal(App.Forms.root_form2.imagestxtclean.Text, File.ReadAllText(folder.GamePath("common/data/images.txt")))
             For Each name In ProgramFolder.TrainPaths.Select(Function(train) "common/data/paths/" & train & ".dat").Concat({"common/data/water.dat", "pc/data/cdimages/paths.img", "pc/data/filelist.pak"})
@@ -203,16 +200,37 @@ Public Class JobTests
         Using folder As New ProgramFolder
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LaunchGTAIV.exe"), folder.GamePath("LaunchGTAIV.exe"))
             folder.Start()
-            Dim log = folder.GamePath("LaunchGTAIV.log")
             App.Forms.Form1.Button12.PerformClick()
             Assert.True(File.Exists(Path.Combine(folder.Program, "Launch.lnk")))
             App.Forms.Form1.Button12.PerformClick()
-            Dim waited = Stopwatch.StartNew()
-            While (Not File.Exists(log) OrElse File.ReadAllLines(log).Length < 2) AndAlso waited.Elapsed.TotalSeconds < 10
-                Threading.Thread.Sleep(100)
-            End While
-            Assert.Equal(2, File.ReadAllLines(log).Length)
-            Assert.All(File.ReadAllLines(log), Sub(line) Assert.StartsWith("LaunchGTAIV.exe started in " & folder.Game, line))
+            Dim log = ProgramFolder.LinesWhenWritten(folder.GamePath("LaunchGTAIV.log"), 2)
+            Assert.Equal(2, log.Length)
+            Assert.All(log, Sub(line) Assert.StartsWith("LaunchGTAIV.exe started in " & folder.Game, line))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SettingsAndHistoryOpenAsDialogs()
+        Using folder As New ProgramFolder
+            folder.Start()
+            App.Forms.Form1.НастройкиToolStripMenuItem1.PerformClick()
+            ProgramFolder.ClickLink(App.Forms.Form1.LinkLabel1)
+            Assert.Equal({"Nastroiki", "Istoria"}, folder.Dialogs)
+            Assert.Contains("//////Menu:OpenSetting//////", Lines(App.Forms.Form2.ListBox1.Items))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GameFolderAndLinksGoToTheDesktopInTheStoredLanguage()
+        Using folder As New ProgramFolder
+            File.WriteAllText(Path.Combine(folder.Program, "Files", "Languages.txt"), "English")
+            folder.Start()
+            Dim editor = App.Forms.Form1
+            editor.ОткрытьПапкуСGTAToolStripMenuItem.PerformClick()
+            ProgramFolder.ClickLink(editor.LinkLabel2)
+            editor.ЭнциклопедияМоддингаRUToolStripMenuItem.PerformClick()
+            Assert.Equal({folder.Game, "http://www.gtaforums.com/index.php?showtopic=500655&st=0&#entry1061069031", "http://www.gtamodding.com/index.php?title=Main_Page"},
+                         ProgramFolder.LinesWhenWritten(folder.Opened, 3).OrderBy(Function(line) line, StringComparer.Ordinal))
         End Using
     End Sub
 End Class

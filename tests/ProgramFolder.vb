@@ -2,8 +2,9 @@ Imports System.Reflection
 
 ' One try of the program as a user makes it: a program folder holding the build's Files\ with
 ' propitesdir.txt naming a game folder, and that game folder. The program is started from
-' Startingform, and while a test runs a timer answers each message box (keeping its text) and
-' cancels each folder dialog.
+' Startingform, and while a test runs a timer answers each message box (keeping its text), cancels
+' each folder dialog and closes each other dialog (keeping its name). BROWSER names a script that
+' records what the desktop's opener (xdg-open) hands it.
 Public Class ProgramFolder
     Implements IDisposable
 
@@ -17,6 +18,8 @@ Public Class ProgramFolder
     Public ReadOnly Program As String = Path.Combine(Root, "program")
     Public ReadOnly Game As String = Path.Combine(Root, "game")
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Dialogs As New List(Of String)
+    Public ReadOnly Opened As String = Path.Combine(Root, "opened.txt")
     Private ReadOnly Answerer As New Timer With {.Interval = 50}
 
     Public Sub New()
@@ -32,6 +35,10 @@ Public Class ProgramFolder
         Next
         WriteGame("common/data/gta.dat", String.Join(vbCrLf, Header) & vbCrLf & "IDE pc:/data/maps/props/a.ide" & vbCrLf & "IPL pc:/data/maps/manhat/m.wpl" & vbCrLf)
         WriteGame("common/data/images.txt", "pc:/data/maps/props/a.img" & vbCrLf & "pc:/data/maps/manhat/m.img" & vbCrLf)
+        Dim browser = Path.Combine(Root, "browser")
+        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & Opened & "'" & vbLf)
+        Shell("chmod +x """ & browser & """", AppWinStyle.Hide, True)
+        Environment.SetEnvironmentVariable("BROWSER", browser)
         Directory.SetCurrentDirectory(Program)
         AddHandler Answerer.Tick, AddressOf Answer
         Answerer.Start()
@@ -62,6 +69,11 @@ Public Class ProgramFolder
                     form.Close()
                 Case "DialogForm"
                     form.Close()
+                Case Else
+                    If form.Modal Then
+                        Dialogs.Add(form.Name)
+                        form.Close()
+                    End If
             End Select
         Next
     End Sub
@@ -70,6 +82,20 @@ Public Class ProgramFolder
     Public Shared Sub Click(ByVal control As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
+
+    ' Raises a link label's LinkClicked as a click on its link does.
+    Public Shared Sub ClickLink(ByVal label As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(label, {New LinkLabelLinkClickedEventArgs(label.Links(0))})
+    End Sub
+
+    ' The lines of a file that a program started apart from the test writes, once there are count.
+    Public Shared Function LinesWhenWritten(ByVal file As String, ByVal count As Integer) As String()
+        Dim waited = Stopwatch.StartNew()
+        While (Not IO.File.Exists(file) OrElse IO.File.ReadAllLines(file).Length < count) AndAlso waited.Elapsed.TotalSeconds < 10
+            Threading.Thread.Sleep(100)
+        End While
+        Return If(IO.File.Exists(file), IO.File.ReadAllLines(file), {})
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Answerer.Dispose()
