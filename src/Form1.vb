@@ -1,10 +1,10 @@
 Imports System.IO
 Public Class Form1
     Private Sub testostatki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' On Error Resume Next continues after any failed statement. A cancelled dialog or an
-        ' unreadable gta.dat still runs the lines below and enables the save buttons.
+        ' On Error Resume Next continues after any failed statement, so a cancelled dialog and an
+        ' unreadable gta.dat each end the load before the lines that depend on them.
         On Error Resume Next
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         On Error Resume Next
         ' These are rootform's boxes, not this form's TextBox1 to TextBox5: gta.dat, paths.img,
         ' game root, filelist.pak and images.txt. Every later save, launch and delete path is
@@ -16,6 +16,8 @@ Public Class Form1
         rootform.TextBox5.Text = FolderBrowserDialog1.SelectedPath + "\common\data\images.txt"
         On Error Resume Next
         gtadat = New StreamReader(rootform.TextBox1.Text)
+        If Err.Number <> 0 Then Exit Sub
+        CheckedListBox1.Items.Clear()
         Do While gtadat.Peek > -1
             CheckedListBox1.Items.Add(gtadat.ReadLine())
         Loop
@@ -24,8 +26,8 @@ Public Class Form1
         ToolStripProgressBar1.Enabled = True
         Button6.Enabled = True
         On Error Resume Next
-        ' Lines just loaded come in unchecked, so the flip marks them all as kept. Lines already
-        ' in the list from an earlier load get their state inverted.
+        ' The list was cleared before the load and its lines come in unchecked, so the flip marks
+        ' them all as kept.
         For N As Integer = 0 To CheckedListBox1.Items.Count - 1
             CheckedListBox1.SetItemChecked(N, Not CheckedListBox1.GetItemChecked(N))
         Next N
@@ -39,8 +41,8 @@ Public Class Form1
     ''' Builds a new gta.dat from a fixed header followed by the checked lines in list order. It
     ''' writes that file and images.txt under rootform.TextBox7\Files, optionally swaps in the
     ''' replacement data files, copies the new lists over the originals, and then recycles the
-    ''' renamed originals. Nothing here catches exceptions, so a failure at any step leaves the
-    ''' steps after it undone.
+    ''' renamed originals. A step that fails between the renames and the copy back puts the renamed
+    ''' originals back and shows its error, so neither list is lost.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Form2.ListBox1.Items.Add("//////Clean:Start cleaned//////")
@@ -79,6 +81,7 @@ Public Class Form1
         ' the new gta.dat depends on it. A gtaold.dat already in that folder makes this rename
         ' throw.
         My.Computer.FileSystem.RenameFile(rootform.TextBox1.Text, "gtaold.dat")
+        Try
         ' The new name ends in .dat, and the recycle step below looks for exactly that name.
         My.Computer.FileSystem.RenameFile(rootform.TextBox5.Text, "imagesold.dat")
         ToolStripProgressBar2.Value = 40
@@ -99,8 +102,7 @@ Public Class Form1
         Form2.ListBox1.Items.Add("//////Clean:checkbox//////")
         If FilelistpakToolStripMenuItem.Checked = True Then
             ' Each swap deletes before copying, because CopyFile will not overwrite. AllDialogs
-            ' lets the user confirm, and cancelling throws, which ends the save after the lists
-            ' were renamed.
+            ' lets the user confirm, and cancelling throws, which ends the save in the Catch below.
             My.Computer.FileSystem.DeleteFile(rootform.TextBox4.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\filelist.pak", rootform.TextBox4.Text)
         End If
@@ -143,6 +145,13 @@ Public Class Form1
         ' exists.
         My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\gtaper.dat", rootform.TextBox1.Text)
         My.Computer.FileSystem.CopyFile(rootform.TextBox7.Text + "\Files\imagesedit.txt", rootform.TextBox5.Text)
+        Catch ex As Exception
+            My.Computer.FileSystem.MoveFile(rootform.TextBox3.Text + "\common\data\gtaold.dat", rootform.TextBox1.Text, True)
+            If Not File.Exists(rootform.TextBox5.Text) Then My.Computer.FileSystem.MoveFile(rootform.TextBox3.Text + "\common\data\imagesold.dat", rootform.TextBox5.Text)
+            ToolStripProgressBar2.Value = 0
+            MessageBox.Show(ex.Message, "Map cleaner RAGE", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         ToolStripProgressBar2.Value = 95
         Form2.ListBox1.Items.Add("//////Clean:Deleteoldfiles//////")
         MessageBox.Show("Delete old files!", "Map cleaner RAGE", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -174,31 +183,33 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Edit removes the line equal to TextBox4, the text captured when the row was clicked, then
-    ''' inserts TextBox1 at the index in TextBox3. If an equal line sits earlier in the list, Remove
-    ''' takes that one instead, and the insert lands one place off. The new item is inserted
-    ''' unchecked, so the edited line is dropped on save unless it is ticked again.
+    ''' Edit removes the row at the index in TextBox3, the row that was clicked, then inserts
+    ''' TextBox1 there, ticked, so the edited line is saved. With no row clicked (an empty index, or
+    ''' -1) there is nothing to edit.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Form2.ListBox1.Items.Add("//////gta.dat:EditItem//////")
-        CheckedListBox1.Items.Remove(TextBox4.Text)
+        If TextBox3.Text = "" Or TextBox3.Text = "-1" Then Exit Sub
+        CheckedListBox1.Items.RemoveAt(TextBox3.Text)
         ' The index is implicitly converted from text: a non-numeric value throws, and one past
         ' Count throws. Because the old row was removed first, inserting at its old index puts the
         ' edited line back in place.
         CheckedListBox1.Items.Insert(TextBox3.Text, TextBox1.Text)
+        CheckedListBox1.SetItemChecked(TextBox3.Text, True)
     End Sub
     Private Sub RootformToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         rootform.Show()
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Form2.ListBox1.Items.Add("//////gta.dat:NewItem//////")
-        CheckedListBox1.Items.Insert(TextBox3.Text, TextBox1.Text)
+        ' With no row clicked the position is empty (or -1), and the new line goes to the top.
+        CheckedListBox1.Items.Insert(Math.Max(Val(TextBox3.Text), 0), TextBox1.Text)
+        CheckedListBox1.SetItemChecked(Math.Max(Val(TextBox3.Text), 0), True)
     End Sub
 
     ''' <summary>
     ''' CheckOnClick is on, so this click also toggles the row's check. TextBox3 gets the index as
-    ''' text, which Button5 and Button6 convert back to an integer. TextBox4 keeps the original text
-    ''' so Button6 can find the row after TextBox1 is edited.
+    ''' text, which Button5 and Button6 convert back to an integer. TextBox4 keeps the original text.
     ''' </summary>
     Private Sub CheckedListBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckedListBox1.Click
         TextBox1.Text = CheckedListBox1.SelectedItem
@@ -224,8 +235,9 @@ Public Class Form1
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Form2.ListBox1.Items.Add("//////images.txt:NewItem//////")
-        ' Inserting at the selected index places the new line above the selected one.
-        ListBox1.Items.Insert(TextBox2.Text, TextBox7.Text)
+        ' Inserting at the selected index places the new line above the selected one; with no row
+        ' selected (an empty index, or -1 after a delete) it goes to the top.
+        ListBox1.Items.Insert(Math.Max(Val(TextBox2.Text), 0), TextBox7.Text)
     End Sub
 
     ''' <summary>
@@ -305,6 +317,14 @@ Public Class Form1
         Label5.Text = "Функции в разработке - >>"
         НастройкиToolStripMenuItem1.Text = "Настройки"
         МенюToolStripMenuItem.Text = "Меню"
+        globalmod.CheckBox1.Text = "Очистка SCO-скриптов"
+        globalmod.CheckBox2.Text = "Очистка Train paths"
+        globalmod.CheckBox3.Text = "Очистка water.dat"
+        globalmod.CheckBox4.Text = "Очистка paths.img"
+        globalmod.CheckBox5.Text = "Очистка Ped Spawn"
+        globalmod.GroupBox1.Text = "Флажки:"
+        globalmod.Label1.Text = "Примечание: программа автоматически очистит файлы и сделает бекап"
+        globalmod.Button1.Text = "Очистить"
         'русский
         rootform.TextBox8.Text = "Russian"
         Try
@@ -480,17 +500,22 @@ Public Class Form1
     ''' <summary>
     ''' Any old copy is deleted first, because DownloadFile without overwrite throws when the
     ''' destination exists. The whole file text must equal one of three strings exactly, so a
-    ''' trailing newline falls through to the error message.
+    ''' trailing newline, or a server that can't be reached, falls through to the error message.
     ''' </summary>
     Private Sub ПроверитьНаНаличиеОбновленийToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПроверитьНаНаличиеОбновленийToolStripMenuItem.Click
         Form2.ListBox1.Items.Add("//////Проверка обновлений//////")
         If File.Exists(rootform.TextBox7.Text + "\CleanerIVVersion.txt") = True Then
             Kill(rootform.TextBox7.Text + "\CleanerIVVersion.txt")
         End If
+        Try
         My.Computer.Network.DownloadFile("http://updates.example/mapcleaner/Map cleaner for GTA IV, GTA EFLC Update/CleanerIVVersion.txt", rootform.TextBox7.Text + "\CleanerIVVersion.txt")
         Dim readfilecom As New StreamReader(rootform.TextBox7.Text + "\CleanerIVVersion.txt")
         rootform.VPTextBox.Text = readfilecom.ReadToEnd
         readfilecom.Close()
+        Catch ex As Exception
+            ' No server or no network: no version text, as for an unknown answer.
+            rootform.VPTextBox.Text = ""
+        End Try
         If rootform.VPTextBox.Text = "Map cleaner for GTA IV 1.8.2 Version 09.06.2012" Then
             Updateform.Label2.Text = "Map cleaner for GTA IV 1.8.2 Version 09.06.2012"
             Updateform.Label1.Text = "У вас стоит последняя версия программы!"
@@ -529,10 +554,15 @@ Public Class Form1
         If File.Exists(rootform.TextBox7.Text + "\CleanerIVVersion.txt") = True Then
             Kill(rootform.TextBox7.Text + "\CleanerIVVersion.txt")
         End If
+        Try
         My.Computer.Network.DownloadFile("http://updates.example/mapcleaner/Map cleaner for GTA IV, GTA EFLC Update/CleanerIVVersion.txt", rootform.TextBox7.Text + "\CleanerIVVersion.txt")
         Dim readfilecom As New StreamReader(rootform.TextBox7.Text + "\CleanerIVVersion.txt")
         rootform.VPTextBox.Text = readfilecom.ReadToEnd
         readfilecom.Close()
+        Catch ex As Exception
+            ' No server or no network: no version text, as for an unknown answer.
+            rootform.VPTextBox.Text = ""
+        End Try
         If rootform.VPTextBox.Text = "Map cleaner for GTA IV 1.8.2 Version 09.06.2012" Then
             Updateform.Label2.Text = "Map cleaner for GTA IV 1.8.2 Version 09.06.2012"
             Updateform.Label1.Text = "У вас стоит последняя версия программы!"

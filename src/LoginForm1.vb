@@ -1,8 +1,9 @@
 Public Class LoginForm1
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        ' The name is checked before the password, so only the first mismatch is reported.
-        If UsernameTextBox.Text = "ВладимирВладимировичПутин" Then
-            If PasswordTextBox.Text = "system.rootform.mapcleanerRAGE" Then
+        ' The name is checked before the password, so only the first mismatch is reported. Both
+        ' come from the settings (App.config): the name, and the password as a salted PBKDF2 hash.
+        If UsernameTextBox.Text = My.Settings.RootformLogin Then
+            If Convert.ToBase64String(New System.Security.Cryptography.Rfc2898DeriveBytes(PasswordTextBox.Text, Convert.FromBase64String(My.Settings.RootformPasswordSalt), 10000).GetBytes(32)) = My.Settings.RootformPasswordHash Then
                 My.Forms.rootform.ShowDialog()
             Else
                 MessageBox.Show("неправильно введён пароль!",

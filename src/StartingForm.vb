@@ -57,6 +57,7 @@ Public Class Startingform
             MessageBox.Show("Не найдена папка Files", "Map cleaner RAGE", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
             Form1.Close()
+            Exit Sub
         End If
         '/////////////'''''''''
         Form2.ListBox1.Items.Add("//////Starting program:propitesdir.txt//////")
@@ -399,8 +400,9 @@ Public Class Startingform
             Me.Close()
             Form1.Close()
             Selectform.Close()
+            Exit Sub
         End If
-        ' Form1 is shown and this window is closed on every path through the method.
+        ' Form1 is shown only when GTAIV.exe was found; the error paths above return first.
         Form1.Show()
         Me.Close()
     End Sub

@@ -48,8 +48,9 @@ Public Class Updateform
             Catch ex As Exception
             End Try
 
-            My.Computer.Network.DownloadFile(rootform.UpdateTextBox.Text, "C:\MCUpdate.exe")
-            System.Diagnostics.Process.Start("C:\MCUpdate.exe")
+            ' The user's temp folder is writable without administrator rights; an earlier download is overwritten.
+            My.Computer.Network.DownloadFile(rootform.UpdateTextBox.Text, IO.Path.GetTempPath() + "MCUpdate.exe", "", "", False, 100000, True)
+            System.Diagnostics.Process.Start(IO.Path.GetTempPath() + "MCUpdate.exe")
             Me.Close()
         End If
         If Label2.Text = "Map cleaner for GTA IV New Version" Then

@@ -19,16 +19,22 @@ Public Class globalmod
         Form2.ListBox1.Items.Add("//////GlobalMod:Editing gta.dat images.txt //////")
 
         Try
-            ' Append is False, so the file's content is replaced. Any exception is swallowed and
-            ' the run goes on.
+            ' Append is False, so the file's content is replaced. A failed write ends the run with
+            ' its error; the backups above are already made.
             My.Computer.FileSystem.WriteAllText(rootform.TextBox1.Text, root_form2.gtadatclean.Text, False)
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Map cleaner RAGE", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Pleasewaitform.Close()
+            Exit Sub
         End Try
         Try
             My.Computer.FileSystem.WriteAllText(rootform.TextBox5.Text, root_form2.imagestxtclean.Text, False)
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Map cleaner RAGE", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Pleasewaitform.Close()
+            Exit Sub
         End Try
         Form2.ListBox1.Items.Add("//////Clean:checkbox//////")
 

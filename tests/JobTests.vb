@@ -31,7 +31,9 @@ Public Class JobTests
         Using folder As New ProgramFolder
             File.Delete(Path.Combine(folder.Program, "Files", "paths.img"))
             folder.Start()
-            Assert.Equal("Не найдена папка Files", folder.Messages.First())
+            Assert.Equal({"Не найдена папка Files"}, folder.Messages)
+            Assert.DoesNotContain("//////Starting program:propitesdir.txt//////", Lines(App.Forms.Form2.ListBox1.Items))
+            Assert.False(App.Forms.Form1.Visible)
         End Using
         Using folder As New ProgramFolder
             File.Delete(Path.Combine(folder.Program, "Files", "propitesdir.txt"))
@@ -44,6 +46,7 @@ Public Class JobTests
             File.Delete(folder.GamePath("GTAIV.exe"))
             folder.Start()
             Assert.Equal({"Не найден GTAIV.exe!"}, folder.Messages)
+            Assert.False(App.Forms.Form1.Visible)
         End Using
     End Sub
 
@@ -53,18 +56,26 @@ Public Class JobTests
             folder.Start()
             Dim editor = App.Forms.Form1
             Assert.False(editor.Button5.Enabled)
-            editor.CheckedListBox1.SelectedIndex = 1
+            ' No row clicked yet: New line puts the line at the top, Edit line has nothing to edit.
+            editor.TextBox1.Text = "IPL pc:/data/maps/manhat/m.wpl"
+            editor.Button5.PerformClick()
+            editor.Button6.PerformClick()
+            Assert.Equal({"IPL pc:/data/maps/manhat/m.wpl", "IDE pc:/data/maps/props/a.ide", "IPL pc:/data/maps/manhat/m.wpl"}, Lines(editor.CheckedListBox1.Items))
+            ' The clicked row is the one edited, not an equal line above it.
+            editor.CheckedListBox1.SelectedIndex = 2
             ProgramFolder.Click(editor.CheckedListBox1)
             Assert.Equal("IPL pc:/data/maps/manhat/m.wpl", editor.TextBox1.Text)
-            Assert.Equal("1", editor.TextBox3.Text)
+            Assert.Equal("2", editor.TextBox3.Text)
+            editor.TextBox1.Text = "IPL pc:/data/maps/manhat/n.wpl"
+            editor.Button6.PerformClick()
+            editor.CheckedListBox1.SelectedIndex = 1
+            ProgramFolder.Click(editor.CheckedListBox1)
             editor.TextBox1.Text = "IDE pc:/data/maps/new.ide"
             editor.Button5.PerformClick()
-            Assert.Equal({"IDE pc:/data/maps/props/a.ide", "IDE pc:/data/maps/new.ide", "IPL pc:/data/maps/manhat/m.wpl"}, Lines(editor.CheckedListBox1.Items))
-            editor.CheckedListBox1.SelectedIndex = 0
-            ProgramFolder.Click(editor.CheckedListBox1)
-            editor.TextBox1.Text = "IDE pc:/data/maps/props/b.ide"
-            editor.Button6.PerformClick()
-            Assert.Equal({"IDE pc:/data/maps/props/b.ide", "IDE pc:/data/maps/new.ide", "IPL pc:/data/maps/manhat/m.wpl"}, Lines(editor.CheckedListBox1.Items))
+            Assert.Equal({"IPL pc:/data/maps/manhat/m.wpl", "IDE pc:/data/maps/new.ide", "IDE pc:/data/maps/props/a.ide", "IPL pc:/data/maps/manhat/n.wpl"}, Lines(editor.CheckedListBox1.Items))
+            ' New and edited lines are ticked, so the save keeps them.
+            Assert.Contains("IDE pc:/data/maps/new.ide", Lines(editor.CheckedListBox1.CheckedItems))
+            Assert.Contains("IPL pc:/data/maps/manhat/n.wpl", Lines(editor.CheckedListBox1.CheckedItems))
             editor.TextBox1.Text = ""
             Assert.False(editor.Button5.Enabled)
             Assert.False(editor.Button6.Enabled)
@@ -85,6 +96,10 @@ Public Class JobTests
             editor.ListBox1.SelectedIndex = 0
             editor.Button8.PerformClick()
             Assert.Equal({"pc:/data/maps/new.img", "pc:/data/maps/manhat/m.img"}, Lines(editor.ListBox1.Items))
+            ' The delete left no row selected: a new line goes to the top.
+            editor.TextBox7.Text = "pc:/data/maps/top.img"
+            editor.Button3.PerformClick()
+            Assert.Equal({"pc:/data/maps/top.img", "pc:/data/maps/new.img", "pc:/data/maps/manhat/m.img"}, Lines(editor.ListBox1.Items))
             editor.TextBox7.Text = ""
             Assert.False(editor.Button3.Enabled)
             Assert.False(editor.Button8.Enabled)
@@ -99,6 +114,15 @@ Public Class JobTests
             Dim editor = App.Forms.Form1
             editor.CheckedListBox1.SetItemChecked(0, False)
             editor.WaterdatToolStripMenuItem.PerformClick()
+            ' A step that fails after the lists were renamed puts them back, and the next save works.
+            Dim gtaDat = File.ReadAllText(folder.GamePath("common/data/gta.dat"))
+            File.Delete(folder.GamePath("common/data/water.dat"))
+            editor.Button2.PerformClick()
+            Assert.Equal(gtaDat, File.ReadAllText(folder.GamePath("common/data/gta.dat")))
+            Assert.True(File.Exists(folder.GamePath("common/data/images.txt")))
+            Assert.Contains("water.dat", folder.Messages.Single())
+            folder.Messages.Clear()
+            folder.WriteGame("common/data/water.dat", "game's water")
             editor.Button2.PerformClick()
             Assert.Equal(ProgramFolder.Header.Concat({"IPL pc:/data/maps/manhat/m.wpl"}), File.ReadAllLines(folder.GamePath("common/data/gta.dat")))
             Assert.Equal({"pc:/data/maps/props/a.img", "pc:/data/maps/manhat/m.img"}, File.ReadAllLines(folder.GamePath("common/data/images.txt")))
@@ -192,6 +216,36 @@ Public Class JobTests
             cleaner.Button3.PerformClick()
             Assert.True(App.Forms.Form1.Visible)
             Assert.Equal(2, App.Forms.Form1.CheckedListBox1.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CompleteCleanStopsWhenAListCannotBeWritten()
+        For Each list In {"common/data/gta.dat", "common/data/images.txt"}
+            Using folder As New ProgramFolder, locked As New FileStream(folder.GamePath(list), FileMode.Open, FileAccess.Read, FileShare.Read)
+                folder.Start()
+                App.Forms.Form1.TabControl1.SelectedTab = App.Forms.Form1.TabPage3
+                App.Forms.Form1.Button4.PerformClick()
+                Dim cleaner = App.Forms.globalmod
+                cleaner.TextBox1.Text = Path.Combine(folder.Root, "backup")
+                cleaner.Button1.PerformClick()
+                Assert.Single(folder.Messages)
+                Assert.DoesNotContain("Complete!", folder.Messages)
+                Assert.True(File.Exists(folder.GamePath("pc/data/maps/manhat/m.wpl")))
+                Assert.False(App.Forms.Pleasewaitform.Visible)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckWithoutTheServerSaysSo()
+        Using folder As New ProgramFolder
+            folder.Start()
+            ' Help > Check for updates is disabled in the designer; enabled here to reach its path.
+            Dim check = App.Forms.Form1.ПроверитьНаНаличиеОбновленийToolStripMenuItem
+            check.Enabled = True
+            check.PerformClick()
+            Assert.Equal({"Сервер обновления недоступен или не работает!"}, folder.Messages)
         End Using
     End Sub
 

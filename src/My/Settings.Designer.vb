@@ -39,6 +39,33 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ВладимирВладимировичПутин")>  _
+        Public ReadOnly Property RootformLogin() As String
+            Get
+                Return CType(Me("RootformLogin"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("rNXnjwD+t2QQpUuSmsp7nA==")>  _
+        Public ReadOnly Property RootformPasswordSalt() As String
+            Get
+                Return CType(Me("RootformPasswordSalt"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Rml5pos0mBdVnlzOG1F1ylNCxArV59T3a5zov1AD9VA=")>  _
+        Public ReadOnly Property RootformPasswordHash() As String
+            Get
+                Return CType(Me("RootformPasswordHash"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
