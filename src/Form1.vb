@@ -480,16 +480,14 @@ Public Class Form1
             System.Diagnostics.Process.Start(rootform.TextBox7.Text + "\Launch.lnk")
         Else
             Form2.ListBox1.Items.Add("//////Starting GTA IV:Creating Shortcut//////")
-            Dim oWS, sLinkFile, ws
-            Dim ws2 = CreateObject("WScript.Shell")
+            Dim sLinkFile, ws
             ws = CreateObject("WScript.Shell")
-            oWS = ws.SpecialFolders("Desktop")
             sLinkFile = ws.CreateShortcut(rootform.TextBox7.Text + "\Launch.lnk")
             With sLinkFile
                 ' ExpandEnvironmentStrings resolves any %VAR% in the stored folder before it
                 ' becomes the target.
-                .TargetPath = ws2.ExpandEnvironmentStrings(rootform.TextBox3.Text + "\LaunchGTAIV.exe")
-                .WorkingDirectory = ws2.ExpandEnvironmentStrings(rootform.TextBox3.Text)
+                .TargetPath = ws.ExpandEnvironmentStrings(rootform.TextBox3.Text + "\LaunchGTAIV.exe")
+                .WorkingDirectory = ws.ExpandEnvironmentStrings(rootform.TextBox3.Text)
                 .WindowStyle = 4
                 .Save()
             End With

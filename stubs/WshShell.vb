@@ -3,10 +3,6 @@
 ' executable launcher that starts TargetPath in WorkingDirectory.
 <System.Runtime.InteropServices.ProgId("WScript.Shell")>
 Public Class WshShell
-    Public Function SpecialFolders(ByVal name As String) As String
-        Return Environment.GetFolderPath([Enum].Parse(GetType(Environment.SpecialFolder), name))
-    End Function
-
     Public Function ExpandEnvironmentStrings(ByVal text As String) As String
         Return Environment.ExpandEnvironmentVariables(text)
     End Function
