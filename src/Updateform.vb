@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Public Class Updateform
 
     Dim WithEvents Glass As New rtaGlassEffect
@@ -6,14 +5,14 @@ Public Class Updateform
 
     Private Sub Glass_GlassEffectDisabled(ByVal sender As Object, ByVal e As System.EventArgs) Handles Glass.GlassEffectDisabled
         Me.Text = "Update"
-        MsgBox("The glass effect has been disabled on this system", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle))
+        MsgBox("The glass effect has been disabled on this system", MsgBoxStyle.Critical)
     End Sub
 
     Private Sub Glass_GlassEffectEnabled(ByVal sender As Object, ByVal e As System.EventArgs) Handles Glass.GlassEffectEnabled
         Glass.TopBarSize = 60
         Glass.UseHandCursorOnTitle = False
 
-        MsgBox("The glass effect has been enabled on this system", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Information, MsgBoxStyle))
+        MsgBox("The glass effect has been enabled on this system", MsgBoxStyle.Information)
     End Sub
    
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
