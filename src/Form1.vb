@@ -35,7 +35,6 @@ Public Class Form1
 
     Dim gtadat As StreamReader
     Dim gtadatper As StreamWriter
-    Dim gtadatper2 As StreamReader
     Dim imagestxt As StreamWriter
     ''' <summary>
     ''' Builds a new gta.dat from a fixed header followed by the checked lines in list order. It

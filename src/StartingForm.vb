@@ -3,9 +3,6 @@
 ''' gta.dat and images.txt into Form1, and collects the map files into the deletefile list.
 ''' </summary>
 Public Class Startingform
-    Dim gtadatper As System.IO.StreamWriter
-    Dim gtadatper2 As System.IO.StreamReader
-    Dim imagestxt As System.IO.StreamWriter
     Dim gtadat As System.IO.StreamReader
     '/////////////////////////////////
     Dim Dirs() As String
@@ -237,7 +234,6 @@ Public Class Startingform
             Me.Close()
             rootform.TextBox1.Text = rootform.TextBox7.Text & "\Files\filelist.pak"
             rootform.TextBox5.Text = rootform.TextBox7.Text & "\Files\filelist.pak"
-            rootform.TextBox1.Text = rootform.TextBox7.Text & "\Files\filelist.pak"
         Else
             Me.Show()
         End If
@@ -266,13 +262,13 @@ Public Class Startingform
             Next
             '///////////////////////
             Label1.Text = "Reading images.txt"
-            Dim gtadatts As System.IO.StreamReader
+            Dim imagestxt As System.IO.StreamReader
             '/////////////////////
-            gtadatts = New System.IO.StreamReader(rootform.TextBox5.Text)
-            While gtadatts.Peek() > -1
-                Form1.ListBox1.Items.Add(gtadatts.ReadLine())
+            imagestxt = New System.IO.StreamReader(rootform.TextBox5.Text)
+            While imagestxt.Peek() > -1
+                Form1.ListBox1.Items.Add(imagestxt.ReadLine())
             End While
-            gtadatts.Close()
+            imagestxt.Close()
             '////////////////////////////
             Form1.Button2.Enabled = True
             Form1.Button3.Enabled = False
@@ -390,9 +386,9 @@ Public Class Startingform
             Label1.Text = "Get the file list"
 
             '/////////////////////////////////
-            Search(rootform.TextBox6.Text, "*" & ".IDE")
-            Search(rootform.TextBox6.Text, "*" & ".img")
-            Search(rootform.TextBox6.Text, "*" & ".wpl")
+            Search(rootform.TextBox6.Text, "*.IDE")
+            Search(rootform.TextBox6.Text, "*.img")
+            Search(rootform.TextBox6.Text, "*.wpl")
             '////////////////////////////}..........................
 
         Else
